@@ -1,0 +1,572 @@
+Partial Public Class FormElectric1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButtonwvpf3ph As System.Windows.Forms.RadioButton
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Labelphase As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents TextBox32 As System.Windows.Forms.TextBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents AboutJobHelperToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintForm1 As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
+
+    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub BtnDCAcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDCAcalc.Click
+
+        If RadioButtonHP.Checked = True Then
+            Label1.Text = "Horsepower"
+        End If
+
+        Dim Volts, Amps, Eff, Hp As Decimal
+
+        ' This block runs on every click, including in kilowatt mode, where the block below then
+        ' overwrites TextBox4. With a zero or non-numeric amps value in kilowatt mode, the message
+        ' appears twice.
+        Try
+            ' Assigning text to Decimal converts it implicitly with the current culture. Empty or
+            ' non-numeric text throws and is caught below.
+            Hp = TextBox2.Text
+            Amps = TextBox1.Text
+            Eff = TextBox3.Text
+
+            ' This uses 746 watts per horsepower. Decimal division by zero throws, so zero amps or
+            ' efficiency ends in the message. For example, 10 hp at 40 A and 0.96 gives 7460 /
+            ' 38.4 ≈ 194.27 V.
+            Volts = (Hp * 746) / (Amps * Eff)
+            TextBox4.Text = Volts
+        Catch ex As Exception
+            MessageBox.Show(" This needs to be a Numeric Value")
+        End Try
+
+
+        If RadiobuttonKW.Checked = True Then
+
+
+            Dim KW As Decimal
+
+            Try
+                Label1.Text = "Kilowatts"
+
+                KW = TextBox2.Text
+                Amps = TextBox1.Text
+                ' For example, 5 kW at 25 A gives 5000 / 25 = 200 V.
+                Volts = (KW * 1000) / Amps
+                TextBox4.Text = Volts
+            Catch ex As Exception
+                MessageBox.Show(" This needs to be a Numeric Value")
+            End Try
+        End If
+
+    End Sub
+
+    Private Sub RadioButtonHP_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonHP.CheckedChanged
+
+        ' Every CheckedChanged handler acts only when its button becomes checked, because the
+        ' event also fires on the button that loses the check.
+        If RadioButtonHP.Checked = True Then
+            Label1.Text = "Horsepower"
+            Lbleff.Visible = True
+            TextBox3.Visible = True
+            TextBox3.Text = "0.96"
+            TextBox3.Enabled = True
+
+
+        End If
+    End Sub
+
+    Private Sub RadiobuttonKW_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadiobuttonKW.CheckedChanged
+
+        If RadiobuttonKW.Checked = True Then
+
+            Label1.Text = "Kilowatts"
+            Lbleff.Visible = False
+            TextBox3.Visible = False
+            ' TextBox3 stays at 0.96 while hidden because the horsepower block in BtnDCAcalc still
+            ' reads it in kilowatt mode. An unconvertible value there would show the message
+            ' before the kilowatt result.
+            TextBox3.Text = "0.96"
+            TextBox3.Enabled = False
+        End If
+
+    End Sub
+
+    Private Sub BtnDCAreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDCAreset.Click
+
+        TextBox1.Text = "0"
+        TextBox2.Text = "0"
+        ' Efficiency resets to 0.96 rather than 0 so the next horsepower calculation does not
+        ' divide by zero.
+        TextBox3.Text = "0.96"
+        TextBox4.Text = "0"
+
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        'Watts ----single phase
+        Dim Amps As Single
+        Dim Hp, Pf As Decimal
+        Dim Kw, volts As Decimal
+        Dim Watts As Decimal
+        Dim Kva As Decimal
+        Dim wattsvtage, hpvtage, kwvtage, kvatage As Decimal
+        ' These are Single, and Decimal mixed with Single is computed in Single. So in every
+        ' branch below, a zero divisor puts Infinity or NaN in TextBox5 instead of raising an
+        ' exception. Only text that fails to convert reaches the Catch.
+        Dim wattsvtage3ph, hpvtage3ph, kwvtage3ph As Single
+
+        ' When no mode button is checked, this falls back to the single-phase watts calculation,
+        ' so the button always gives a result instead of doing nothing.
+        If RadioButtonWVpf.Checked = True OrElse Not (RadioButtonHPvPF.Checked OrElse RadioButtonKWvPF.Checked OrElse RadioButtonKVAv.Checked OrElse RadioButtonwvpf3ph.Checked OrElse RadioButtonHPvPF3ph.Checked OrElse RadioButtonKWvPF3ph.Checked OrElse RadioButtonKVAv3ph.Checked) Then
+            Try
+                wattsvtage = TextBox8.Text
+                volts = TextBox6.Text
+                Watts = TextBox7.Text
+
+                ' TextBox6 is the box the mode handlers label PowerFactor and preset to .96, so
+                ' Amps = Watts / (TextBox8 × TextBox6). For example, 1200 W at 120 and .96 gives
+                ' 1200 / 115.2 ≈ 10.42 A.
+                wattsvtage3ph = wattsvtage * volts
+                Amps = Watts / wattsvtage3ph
+                TextBox5.Text = Amps
+            Catch ex As Exception
+                MessageBox.Show("Please check your numbers1")
+            End Try
+        ElseIf RadioButtonHPvPF.Checked = True Then
+            Try
+                hpvtage = TextBox8.Text
+                volts = TextBox6.Text
+                Pf = TextBox31.Text
+                Hp = TextBox7.Text
+                kwvtage3ph = Hp * 746
+                wattsvtage3ph = hpvtage * Pf * volts
+                Amps = kwvtage3ph / wattsvtage3ph
+                TextBox5.Text = Amps
+
+            Catch ex As Exception
+                MessageBox.Show("Please check your number2s")
+            End Try
+        ElseIf RadioButtonKWvPF.Checked = True Then
+            Try
+                kwvtage = TextBox8.Text
+                volts = TextBox6.Text
+                Kw = TextBox7.Text
+                kwvtage3ph = Kw * 1000
+                wattsvtage3ph = kwvtage * volts
+                Amps = kwvtage3ph / wattsvtage3ph
+                TextBox5.Text = Amps
+            Catch ex As Exception
+                MessageBox.Show("Please check your numbers3")
+            End Try
+        ElseIf RadioButtonKVAv.Checked = True Then
+            Try
+                kvatage = TextBox8.Text
+                Kva = TextBox7.Text
+                kwvtage3ph = Kva * 1000
+                ' Only TextBox8 and TextBox7 are read in kVA mode, so the boxes hidden by that
+                ' mode do not affect the result.
+                Amps = kwvtage3ph / kvatage
+                TextBox5.Text = Amps
+            Catch ex As Exception
+                MessageBox.Show("Please check your numbers4")
+            End Try
+        ElseIf RadioButtonwvpf3ph.Checked = True Then
+            Try
+                wattsvtage = TextBox8.Text
+                volts = TextBox6.Text
+                Watts = TextBox7.Text
+                ' 1.73 approximates the square root of 3 for three-phase loads. For example, 10000
+                ' W at 480 and .96 gives 10000 / (460.8 × 1.73) ≈ 12.54 A.
+                wattsvtage3ph = (wattsvtage * volts) * 1.73
+                Amps = Watts / wattsvtage3ph
+                TextBox5.Text = Amps
+            Catch ex As Exception
+                MessageBox.Show("Please check your numbers5")
+            End Try
+        ElseIf RadioButtonHPvPF3ph.Checked = True Then
+            Try
+                hpvtage = TextBox8.Text
+                volts = TextBox6.Text
+                Pf = TextBox31.Text
+                Hp = TextBox7.Text
+                kwvtage3ph = Hp * 746
+                ' For example, 10 hp with TextBox8 at 480 and 0.96 in both TextBox31 and TextBox6
+                ' gives 7460 / 765.3 ≈ 9.75 A.
+                wattsvtage3ph = (hpvtage * Pf * volts) * 1.73
+                Amps = kwvtage3ph / wattsvtage3ph
+                TextBox5.Text = Amps
+            Catch ex As Exception
+                MessageBox.Show("Please check your numbers6")
+            End Try
+        ElseIf RadioButtonKWvPF3ph.Checked = True Then
+            Try
+                kwvtage = TextBox8.Text
+                volts = TextBox6.Text
+                Kw = TextBox7.Text
+                kwvtage3ph = Kw * 1000
+                wattsvtage3ph = (kwvtage * volts) * 1.73
+                Amps = kwvtage3ph / wattsvtage3ph
+                TextBox5.Text = Amps
+            Catch ex As Exception
+                MessageBox.Show("Please check your numbers7")
+            End Try
+        ElseIf RadioButtonKVAv3ph.Checked = True Then
+            Try
+                kvatage = TextBox8.Text
+                Kva = TextBox7.Text
+                kwvtage3ph = Kva * 1000
+                ' For example, 50 kVA at 480 gives 50000 / 830.4 ≈ 60.21 A.
+                wattsvtage3ph = kvatage * 1.73
+                Amps = kwvtage3ph / wattsvtage3ph
+                TextBox5.Text = Amps
+            Catch ex As Exception
+                MessageBox.Show("Please check your numbers8")
+            End Try
+        End If
+    End Sub
+
+    Private Sub RadioButtonWVpf_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonWVpf.CheckedChanged
+        If RadioButtonWVpf.Checked = True Then
+            TextBox31.Enabled = False
+            TextBox31.Visible = False
+            TextBox6.Enabled = True
+
+            TextBox6.Visible = True
+            TextBox6.Text = ".96"
+            Label4.Enabled = True
+            Label4.Visible = True
+            Label4.Text = "PowerFactor"
+            Label3.Text = "Watts"
+            Label18.Enabled = False
+            Label18.Visible = False
+            Labelphase.Text = "SINGLE PHASE"
+
+
+        End If
+    End Sub
+
+    Private Sub RadioButtonHPvPF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonHPvPF.CheckedChanged
+        If RadioButtonHPvPF.Checked = True Then
+            Label4.Text = "PowerFactor"
+            Label3.Text = "HorsePower"
+            Label18.Enabled = True
+            Label18.Visible = True
+            TextBox31.Enabled = True
+            TextBox31.Visible = True
+            TextBox31.Text = ".96"
+            Labelphase.Text = "SINGLE PHASE"
+
+
+        End If
+    End Sub
+
+    Private Sub RadioButtonKWvPF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKWvPF.CheckedChanged
+        If RadioButtonKWvPF.Checked = True Then
+            Label4.Text = "PowerFactor"
+            Label3.Text = "Kilowatts"
+            Label18.Enabled = False
+            Label18.Visible = False
+            TextBox31.Enabled = False
+            TextBox31.Visible = False
+            Labelphase.Text = "SINGLE PHASE"
+
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' kVA mode reads neither TextBox6 nor TextBox31, so both are hidden along with their labels.
+    ''' </summary>
+    Private Sub RadioButtonKVAv_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKVAv.CheckedChanged
+        If RadioButtonKVAv.Checked = True Then
+            TextBox3.Enabled = False
+            TextBox3.Visible = False
+            TextBox6.Enabled = False
+            TextBox6.Visible = False
+            Label4.Enabled = False
+            Label4.Visible = False
+            Label3.Text = "KVA"
+            Label18.Enabled = False
+            Label18.Visible = False
+            TextBox31.Enabled = False
+            TextBox31.Visible = False
+            Labelphase.Text = "SINGLE PHASE"
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The kVA handlers hide TextBox3 and TextBox6. This handler shows them again and restores the
+    ''' .96 value that the watts branch divides by.
+    ''' </summary>
+    Private Sub RadioButtonwvpf3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonwvpf3ph.CheckedChanged
+        If RadioButtonwvpf3ph.Checked = True Then
+
+            TextBox3.Enabled = True
+            TextBox3.Visible = True
+            TextBox6.Enabled = True
+            TextBox6.Visible = True
+            TextBox6.Text = ".96"
+            Label4.Enabled = True
+            Label4.Visible = True
+            Label4.Text = "PowerFactor"
+            Label3.Text = "Watts"
+            Label18.Enabled = False
+            Label18.Visible = False
+            TextBox31.Enabled = False
+            TextBox31.Visible = False
+            Labelphase.Text = "THREE PHASE"
+
+
+        End If
+    End Sub
+
+    Private Sub RadioButtonHPvPF3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonHPvPF3ph.CheckedChanged
+        If RadioButtonHPvPF3ph.Checked = True Then
+            Label4.Text = "PowerFactor"
+            Label3.Text = "HorsePower"
+            Label18.Enabled = True
+            Label18.Visible = True
+            TextBox31.Enabled = True
+            TextBox31.Visible = True
+            TextBox31.Text = ".96"
+            Labelphase.Text = "THREE PHASE"
+
+
+        End If
+    End Sub
+
+    Private Sub RadioButtonKWvPF3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKWvPF3ph.CheckedChanged
+        If RadioButtonKWvPF3ph.Checked = True Then
+            Label4.Text = "PowerFactor"
+            Label3.Text = "Kilowatts"
+            Label18.Enabled = False
+            Label18.Visible = False
+            TextBox31.Enabled = False
+            TextBox31.Visible = False
+            Labelphase.Text = "THREE PHASE"
+
+
+        End If
+    End Sub
+    Private Sub RadioButtonKVAv3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKVAv3ph.CheckedChanged
+        If RadioButtonKVAv3ph.Checked = True Then
+            TextBox3.Enabled = False
+            TextBox3.Visible = False
+            TextBox6.Enabled = False
+            TextBox6.Visible = False
+            Label4.Enabled = False
+            Label4.Visible = False
+            Label3.Text = "KVA"
+            Label18.Enabled = False
+            Label18.Visible = False
+            TextBox31.Enabled = False
+            TextBox31.Visible = False
+            Labelphase.Text = "THREE PHASE"
+
+        End If
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        TextBox3.Text = "0"
+        TextBox5.Text = "0"
+        ' TextBox6 resets to 0.96 rather than 0 because the watts branches divide by it.
+        TextBox6.Text = "0.96"
+        TextBox7.Text = "0"
+        TextBox8.Text = "0"
+        TextBox31.Text = "0"
+    End Sub
+
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+        If RadioButton1.Checked = True Then
+            Label28.Text = "DIRECT CURRENT"
+            Label31.Enabled = False
+            Label31.Visible = False
+            TextBox32.Enabled = False
+            TextBox32.Visible = False
+
+
+        End If
+    End Sub
+
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+        If RadioButton2.Checked = True Then
+            Label28.Text = "SINGLE PHASE"
+            Label31.Enabled = True
+            Label31.Visible = True
+            TextBox32.Enabled = True
+            TextBox32.Visible = True
+
+
+        End If
+    End Sub
+
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
+        If RadioButton3.Checked = True Then
+            Label28.Text = "THREE PHASE"
+            Label31.Enabled = True
+            Label31.Visible = True
+            TextBox32.Enabled = True
+            TextBox32.Visible = True
+
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This restores the three-phase caption when the tab is clicked while RadioButton3 is checked.
+    ''' </summary>
+    Private Sub TabHorsepower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabHorsepower.Click
+        If RadioButton3.Checked = True Then
+            Label28.Text = "THREE PHASE"
+        End If
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+
+        Dim Hp, Amps, Volts, Watts, Pf, Eff As Decimal
+
+        ' With no phase button checked, this falls back to the direct-current formula.
+        If RadioButton1.Checked = True OrElse Not (RadioButton2.Checked OrElse RadioButton3.Checked) Then
+            Try
+
+                Eff = TextBox11.Text
+                Amps = TextBox9.Text
+                Volts = TextBox10.Text
+
+                ' The divisor 746 is constant, so only text that fails to convert reaches the
+                ' Catch, and an empty box counts as such. For example, 0.9 × 20 A × 240 V = 4320
+                ' W, about 5.79 hp.
+                Watts = Eff * Amps * Volts
+
+                Hp = Watts / 746
+
+                TextBox12.Text = Hp
+            Catch ex As Exception
+                MessageBox.Show("Please check your Numbers")
+            End Try
+
+        ElseIf RadioButton2.Checked = True Then
+
+
+            Try
+
+                Eff = TextBox11.Text
+                Amps = TextBox9.Text
+                Volts = TextBox10.Text
+                Pf = TextBox32.Text
+
+                Watts = Eff * Amps * Volts * Pf
+
+                Hp = Watts / 746
+
+                TextBox12.Text = Hp
+            Catch ex As Exception
+                MessageBox.Show("Please check your Numbers")
+            End Try
+
+        ElseIf RadioButton3.Checked = True Then
+
+
+            Try
+                Eff = TextBox11.Text
+                Amps = TextBox9.Text
+                Volts = TextBox10.Text
+                Pf = TextBox32.Text
+
+                ' The 1.73 literal is Double, so the product is computed in Double and converted
+                ' back to Decimal on assignment. For example, 0.9 × 20 × 480 × 0.96 × 1.73 ≈ 14347
+                ' W, about 19.23 hp.
+                Watts = (Eff * Amps * Volts * Pf) * 1.73
+
+                Hp = Watts / 746
+
+                TextBox12.Text = Hp
+            Catch ex As Exception
+                MessageBox.Show("Please check your Numbers")
+            End Try
+
+
+        End If
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        TextBox9.Text = "0"
+        TextBox10.Text = "0"
+        TextBox11.Text = "0"
+        TextBox12.Text = "0"
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+
+        Try
+
+            Dim Load, PowFactor, KVA As Decimal
+            PowFactor = TextBox14.Text
+            Load = TextBox13.Text
+
+            ' The result is the product of TextBox14 and TextBox13. With no division, only text
+            ' that fails to convert reaches the Catch.
+            KVA = PowFactor * Load
+            TextBox15.Text = KVA
+        Catch ex As Exception
+            MessageBox.Show("Please check your Numbers")
+        End Try
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        TextBox14.Text = "0"
+        TextBox13.Text = "0"
+        TextBox15.Text = "0"
+
+    End Sub
+
+    Private Sub RadioButton6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
+        If RadioButton6.Checked = True Then
+            Label32.Text = "DIRECT CURRENT"
+            label99.Visible = False
+            TextBox29.Visible = False
+            TextBox29.Enabled = False
+        End If
+    End Sub
+
+    Private Sub RadioButton5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
+        If RadioButton5.Checked = True Then
+            Label32.Text = "SINGLE PHASE"
+            label99.Visible = True
+            TextBox29.Visible = True
+            TextBox29.Enabled = True
+        End If
+    End Sub
+
+    Private Sub RadioButton4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
+        If RadioButton4.Checked = True Then
+            Label32.Text = "THREE PHASE"
+            label99.Visible = True
+            TextBox29.Visible = True
+            TextBox29.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        TextBox30.Text = "0"
+        TextBox29.Text = "0"
+        TextBox28.Text = "0"
+        TextBox27.Text = "0"
+
+    End Sub
+
+End Class
