@@ -25,31 +25,26 @@ Partial Public Class FormElectric1
 
     Private Sub BtnDCAcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDCAcalc.Click
 
-        If RadioButtonHP.Checked = True Then
-            Label1.Text = "Horsepower"
-        End If
-
         Dim Volts, Amps, Eff, Hp As Decimal
 
-        ' This block runs on every click, including in kilowatt mode, where the block below then
-        ' overwrites TextBox4. With a zero or non-numeric amps value in kilowatt mode, the message
-        ' appears twice.
-        Try
-            ' Assigning text to Decimal converts it implicitly with the current culture. Empty or
-            ' non-numeric text throws and is caught below.
-            Hp = TextBox2.Text
-            Amps = TextBox1.Text
-            Eff = TextBox3.Text
+        If RadioButtonHP.Checked = True Then
+            Label1.Text = "Horsepower"
+            Try
+                ' Assigning text to Decimal converts it implicitly with the current culture. Empty or
+                ' non-numeric text throws and is caught below.
+                Hp = TextBox2.Text
+                Amps = TextBox1.Text
+                Eff = TextBox3.Text
 
-            ' This uses 746 watts per horsepower. Decimal division by zero throws, so zero amps or
-            ' efficiency ends in the message. For example, 10 hp at 40 A and 0.96 gives 7460 /
-            ' 38.4 ≈ 194.27 V.
-            Volts = (Hp * 746) / (Amps * Eff)
-            TextBox4.Text = Volts
-        Catch ex As Exception
-            MessageBox.Show(" This needs to be a Numeric Value")
-        End Try
-
+                ' This uses 746 watts per horsepower. Decimal division by zero throws, so zero amps or
+                ' efficiency ends in the message. For example, 10 hp at 40 A and 0.96 gives 7460 /
+                ' 38.4 ≈ 194.27 V.
+                Volts = (Hp * 746) / (Amps * Eff)
+                TextBox4.Text = Volts
+            Catch ex As Exception
+                MessageBox.Show(" This needs to be a Numeric Value")
+            End Try
+        End If
 
         If RadiobuttonKW.Checked = True Then
 
@@ -93,9 +88,6 @@ Partial Public Class FormElectric1
             Label1.Text = "Kilowatts"
             Lbleff.Visible = False
             TextBox3.Visible = False
-            ' TextBox3 stays at 0.96 while hidden because the horsepower block in BtnDCAcalc still
-            ' reads it in kilowatt mode. An unconvertible value there would show the message
-            ' before the kilowatt result.
             TextBox3.Text = "0.96"
             TextBox3.Enabled = False
         End If
@@ -122,10 +114,9 @@ Partial Public Class FormElectric1
         Dim Watts As Decimal
         Dim Kva As Decimal
         Dim wattsvtage, hpvtage, kwvtage, kvatage As Decimal
-        ' These are Single, and Decimal mixed with Single is computed in Single. So in every
-        ' branch below, a zero divisor puts Infinity or NaN in TextBox5 instead of raising an
-        ' exception. Only text that fails to convert reaches the Catch.
-        Dim wattsvtage3ph, hpvtage3ph, kwvtage3ph As Single
+        ' These are Decimal, so in every branch below a zero divisor raises an exception and
+        ' ends in the message, as text that fails to convert does.
+        Dim wattsvtage3ph, hpvtage3ph, kwvtage3ph As Decimal
 
         ' When no mode button is checked, this falls back to the single-phase watts calculation,
         ' so the button always gives a result instead of doing nothing.
@@ -291,8 +282,6 @@ Partial Public Class FormElectric1
     ''' </summary>
     Private Sub RadioButtonKVAv_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKVAv.CheckedChanged
         If RadioButtonKVAv.Checked = True Then
-            TextBox3.Enabled = False
-            TextBox3.Visible = False
             TextBox6.Enabled = False
             TextBox6.Visible = False
             Label4.Enabled = False
@@ -308,14 +297,11 @@ Partial Public Class FormElectric1
     End Sub
 
     ''' <summary>
-    ''' The kVA handlers hide TextBox3 and TextBox6. This handler shows them again and restores the
+    ''' The kVA handlers hide TextBox6. This handler shows it again and restores the
     ''' .96 value that the watts branch divides by.
     ''' </summary>
     Private Sub RadioButtonwvpf3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonwvpf3ph.CheckedChanged
         If RadioButtonwvpf3ph.Checked = True Then
-
-            TextBox3.Enabled = True
-            TextBox3.Visible = True
             TextBox6.Enabled = True
             TextBox6.Visible = True
             TextBox6.Text = ".96"
@@ -363,8 +349,6 @@ Partial Public Class FormElectric1
     End Sub
     Private Sub RadioButtonKVAv3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKVAv3ph.CheckedChanged
         If RadioButtonKVAv3ph.Checked = True Then
-            TextBox3.Enabled = False
-            TextBox3.Visible = False
             TextBox6.Enabled = False
             TextBox6.Visible = False
             Label4.Enabled = False
@@ -380,7 +364,6 @@ Partial Public Class FormElectric1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        TextBox3.Text = "0"
         TextBox5.Text = "0"
         ' TextBox6 resets to 0.96 rather than 0 because the watts branches divide by it.
         TextBox6.Text = "0.96"

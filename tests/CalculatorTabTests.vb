@@ -1,0 +1,150 @@
+Public Class CalculatorTabTests
+
+    <Fact>
+    Public Sub DcAmperesKilowattModeAndOneMessageForALetter()
+        Using form = OpenWindow()
+            form.TextBox1.Text = "200"
+            form.TextBox2.Text = "5"
+            Assert.Empty(Click(form.BtnDCAcalc))
+            Assert.Equal("25", form.TextBox4.Text)
+
+            form.TextBox1.Text = "x"
+            Assert.Equal({" This needs to be a Numeric Value"}, Click(form.BtnDCAcalc))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DcAmperesHorsepowerMode()
+        Using form = OpenWindow()
+            form.RadioButtonHP.Checked = True
+            Assert.Equal("Horsepower", form.Label1.Text)
+            Assert.True(form.TextBox3.Visible)
+            form.TextBox2.Text = "10"
+            form.TextBox1.Text = "40"
+            Assert.Empty(Click(form.BtnDCAcalc))
+            Assert.Equal(194.27D, Rounded(form.TextBox4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AcAmperesEightModes()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabACamps
+            Dim modes = {Tuple.Create(form.RadioButtonWVpf, "1200", 2.6D, "Watts", "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButtonHPvPF, "10", 16.86D, "HorsePower", "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButtonKWvPF, "10", 21.7D, "Kilowatts", "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButtonKVAv, "50", 104.17D, "KVA", "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButtonwvpf3ph, "10000", 12.54D, "Watts", "THREE PHASE"),
+                         Tuple.Create(form.RadioButtonHPvPF3ph, "10", 9.75D, "HorsePower", "THREE PHASE"),
+                         Tuple.Create(form.RadioButtonKWvPF3ph, "20", 25.09D, "Kilowatts", "THREE PHASE"),
+                         Tuple.Create(form.RadioButtonKVAv3ph, "50", 60.21D, "KVA", "THREE PHASE")}
+            For Each mode In modes
+                mode.Item1.Checked = True
+                Assert.Equal(mode.Item4, form.Label3.Text)
+                Assert.Equal(mode.Item5, form.Labelphase.Text)
+                Assert.Equal(mode.Item4 <> "KVA", form.TextBox6.Visible)
+                Assert.Equal(mode.Item4 = "HorsePower", form.TextBox31.Visible)
+                form.TextBox8.Text = "480"
+                form.TextBox6.Text = ".96"
+                form.TextBox31.Text = ".96"
+                form.TextBox7.Text = mode.Item2
+                Assert.Empty(Click(form.Button2))
+                Assert.Equal(mode.Item3, Rounded(form.TextBox5))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AcAmperesCalculateAfterResetShowsTheMessage()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabACamps
+            Click(form.Button1)
+            Assert.Equal({"Please check your numbers1"}, Click(form.Button2))
+            Assert.Equal("0", form.TextBox5.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AcAmperesKvaModeAndResetLeaveTheDcEfficiencyBox()
+        Using form = OpenWindow()
+            form.RadioButtonHP.Checked = True
+            form.TabHP.SelectedTab = form.TabACamps
+            form.RadioButtonKVAv.Checked = True
+            form.RadioButtonKVAv3ph.Checked = True
+            Click(form.Button1)
+            form.TabHP.SelectedTab = form.TabDCamps
+            Assert.True(form.TextBox3.Visible)
+            form.TextBox2.Text = "10"
+            form.TextBox1.Text = "40"
+            Assert.Empty(Click(form.BtnDCAcalc))
+            Assert.Equal(194.27D, Rounded(form.TextBox4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HorsePowerThreeModes()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabHorsepower
+            Dim modes = {Tuple.Create(form.RadioButton1, 11.58D, "DIRECT CURRENT"),
+                         Tuple.Create(form.RadioButton2, 11.12D, "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButton3, 19.24D, "THREE PHASE")}
+            For Each mode In modes
+                mode.Item1.Checked = True
+                Assert.Equal(mode.Item3, form.Label28.Text)
+                Assert.Equal(mode.Item1 IsNot form.RadioButton1, form.TextBox32.Visible)
+                form.TextBox11.Text = "0.9"
+                form.TextBox9.Text = "20"
+                form.TextBox10.Text = "480"
+                form.TextBox32.Text = "0.96"
+                Assert.Empty(Click(form.Button4))
+                Assert.Equal(mode.Item2, Rounded(form.TextBox12))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Wattage()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabWatts
+            form.TextBox14.Text = "120"
+            form.TextBox13.Text = "10"
+            Assert.Empty(Click(form.Button6))
+            Assert.Equal("1200", form.TextBox15.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KilowattsModeButtons()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabKW
+            form.RadioButton6.Checked = True
+            Assert.Equal("DIRECT CURRENT", form.Label32.Text)
+            Assert.False(form.TextBox29.Visible)
+            form.RadioButton5.Checked = True
+            Assert.Equal("SINGLE PHASE", form.Label32.Text)
+            Assert.True(form.TextBox29.Visible)
+            form.RadioButton4.Checked = True
+            Assert.Equal("THREE PHASE", form.Label32.Text)
+            Assert.True(form.TextBox29.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EachResetClearsItsTab()
+        Using form = OpenWindow()
+            Dim tabs = {Tuple.Create(form.TabDCamps, form.BtnDCAreset, {form.TextBox1, form.TextBox2, form.TextBox3, form.TextBox4}, {"0", "0", "0.96", "0"}),
+                        Tuple.Create(form.TabACamps, form.Button1, {form.TextBox5, form.TextBox6, form.TextBox7, form.TextBox8, form.TextBox31}, {"0", "0.96", "0", "0", "0"}),
+                        Tuple.Create(form.TabHorsepower, form.Button3, {form.TextBox9, form.TextBox10, form.TextBox11, form.TextBox12}, {"0", "0", "0", "0"}),
+                        Tuple.Create(form.TabWatts, form.Button5, {form.TextBox13, form.TextBox14, form.TextBox15}, {"0", "0", "0"}),
+                        Tuple.Create(form.TabKW, form.Button13, {form.TextBox27, form.TextBox28, form.TextBox29, form.TextBox30}, {"0", "0", "0", "0"})}
+            For Each page In tabs
+                form.TabHP.SelectedTab = page.Item1
+                For Each box In page.Item3
+                    box.Text = "7"
+                Next
+                Click(page.Item2)
+                Assert.Equal(page.Item4, page.Item3.Select(Function(box) box.Text).ToArray())
+            Next
+        End Using
+    End Sub
+End Class
