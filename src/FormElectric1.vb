@@ -552,4 +552,65 @@ Partial Public Class FormElectric1
 
     End Sub
 
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+
+        Dim Volts, Pf, Amps, KW As Decimal
+
+        Try
+            Volts = TextBox30.Text
+            Amps = TextBox28.Text
+
+            ' Direct current has no power factor, so TextBox29 is hidden and not read.
+            If RadioButton6.Checked = True Then
+                KW = (Volts * Amps) / 1000
+            ElseIf RadioButton5.Checked = True Then
+                Pf = TextBox29.Text
+                KW = (Volts * Amps * Pf) / 1000
+            ElseIf RadioButton4.Checked = True Then
+                Pf = TextBox29.Text
+                KW = (Volts * Amps * Pf * 1.73) / 1000
+            End If
+            TextBox27.Text = KW
+        Catch ex As Exception
+            MessageBox.Show("Please check your Numbers")
+        End Try
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+
+        Dim Volts, Amps, KVA As Decimal
+
+        Try
+            Volts = TextBox18.Text
+            Amps = TextBox17.Text
+
+            If RadioButton8.Checked = True Then
+                KVA = (Volts * Amps) / 1000
+            ElseIf RadioButton7.Checked = True Then
+                KVA = (Volts * Amps * 1.73) / 1000
+            End If
+            TextBox19.Text = KVA
+        Catch ex As Exception
+            MessageBox.Show("Please check your Numbers")
+        End Try
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        TextBox18.Text = "0"
+        TextBox17.Text = "0"
+        TextBox19.Text = "0"
+    End Sub
+
+    Private Sub RadioButton8_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton8.CheckedChanged
+        If RadioButton8.Checked = True Then
+            Label26.Text = "SINGLE PHASE"
+        End If
+    End Sub
+
+    Private Sub RadioButton7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton7.CheckedChanged
+        If RadioButton7.Checked = True Then
+            Label26.Text = "THREE PHASE"
+        End If
+    End Sub
+
 End Class

@@ -130,13 +130,64 @@ Public Class CalculatorTabTests
     End Sub
 
     <Fact>
+    Public Sub KilowattsThreeModes()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabKW
+            Dim modes = {Tuple.Create(form.RadioButton6, "240", 4.8D),
+                         Tuple.Create(form.RadioButton5, "240", 4.32D),
+                         Tuple.Create(form.RadioButton4, "480", 14.95D)}
+            For Each mode In modes
+                mode.Item1.Checked = True
+                form.TextBox30.Text = mode.Item2
+                form.TextBox29.Text = "0.9"
+                form.TextBox28.Text = "20"
+                Assert.Empty(Click(form.Button14))
+                Assert.Equal(mode.Item3, Rounded(form.TextBox27))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KilowattsReadsThePowerFactorOnlyOnAlternatingCurrent()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabKW
+            form.RadioButton6.Checked = True
+            form.TextBox30.Text = "240"
+            form.TextBox29.Text = "x"
+            form.TextBox28.Text = "20"
+            Assert.Empty(Click(form.Button14))
+            Assert.Equal(4.8D, Rounded(form.TextBox27))
+            form.RadioButton5.Checked = True
+            Assert.Equal({"Please check your Numbers"}, Click(form.Button14))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KilovoltAmperesTwoModesAndCaption()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabKVA
+            Dim modes = {Tuple.Create(form.RadioButton8, "240", 12D, "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButton7, "480", 41.52D, "THREE PHASE")}
+            For Each mode In modes
+                mode.Item1.Checked = True
+                Assert.Equal(mode.Item4, form.Label26.Text)
+                form.TextBox18.Text = mode.Item2
+                form.TextBox17.Text = "50"
+                Assert.Empty(Click(form.Button8))
+                Assert.Equal(mode.Item3, Rounded(form.TextBox19))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EachResetClearsItsTab()
         Using form = OpenWindow()
             Dim tabs = {Tuple.Create(form.TabDCamps, form.BtnDCAreset, {form.TextBox1, form.TextBox2, form.TextBox3, form.TextBox4}, {"0", "0", "0.96", "0"}),
                         Tuple.Create(form.TabACamps, form.Button1, {form.TextBox5, form.TextBox6, form.TextBox7, form.TextBox8, form.TextBox31}, {"0", "0.96", "0", "0", "0"}),
                         Tuple.Create(form.TabHorsepower, form.Button3, {form.TextBox9, form.TextBox10, form.TextBox11, form.TextBox12}, {"0", "0", "0", "0"}),
                         Tuple.Create(form.TabWatts, form.Button5, {form.TextBox13, form.TextBox14, form.TextBox15}, {"0", "0", "0"}),
-                        Tuple.Create(form.TabKW, form.Button13, {form.TextBox27, form.TextBox28, form.TextBox29, form.TextBox30}, {"0", "0", "0", "0"})}
+                        Tuple.Create(form.TabKW, form.Button13, {form.TextBox27, form.TextBox28, form.TextBox29, form.TextBox30}, {"0", "0", "0", "0"}),
+                        Tuple.Create(form.TabKVA, form.Button7, {form.TextBox17, form.TextBox18, form.TextBox19}, {"0", "0", "0"})}
             For Each page In tabs
                 form.TabHP.SelectedTab = page.Item1
                 For Each box In page.Item3
