@@ -613,4 +613,106 @@ Partial Public Class FormElectric1
         End If
     End Sub
 
+    Private Sub RadioButton11_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton11.CheckedChanged
+        If RadioButton11.Checked = True Then
+            LabelVolts2.Text = "Voltage"
+            LabelAmps2.Text = "Amperage"
+            LabelReact2.Visible = False
+            TextBox16.Visible = False
+            TextBox16.Enabled = False
+        End If
+    End Sub
+
+    Private Sub RadioButton10_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton10.CheckedChanged
+        If RadioButton10.Checked = True Then
+            LabelVolts2.Text = "Resistance"
+            LabelAmps2.Text = "Reactance"
+            LabelReact2.Visible = False
+            TextBox16.Visible = False
+            TextBox16.Enabled = False
+        End If
+    End Sub
+
+    Private Sub RadioButton9_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton9.CheckedChanged
+        If RadioButton9.Checked = True Then
+            LabelVolts2.Text = "Resistance"
+            LabelAmps2.Text = "Inductive Reactance"
+            LabelReact2.Text = "Capacitive Reactance"
+            LabelReact2.Visible = True
+            TextBox16.Visible = True
+            TextBox16.Enabled = True
+        End If
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+
+        Dim Volts, Amps, Resistance, Reactance, Capacitive, Impedance As Decimal
+
+        Try
+            If RadioButton11.Checked = True Then
+                Volts = TextBox21.Text
+                Amps = TextBox20.Text
+                Impedance = Volts / Amps
+            ElseIf RadioButton10.Checked = True Then
+                Resistance = TextBox21.Text
+                Reactance = TextBox20.Text
+                Impedance = Math.Sqrt(Resistance ^ 2 + Reactance ^ 2)
+            ElseIf RadioButton9.Checked = True Then
+                Resistance = TextBox21.Text
+                Reactance = TextBox20.Text
+                Capacitive = TextBox16.Text
+                Impedance = Math.Sqrt(Resistance ^ 2 + (Reactance - Capacitive) ^ 2)
+            End If
+            TextBox22.Text = Impedance
+        Catch ex As Exception
+            MessageBox.Show("Please check your Numbers")
+        End Try
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        TextBox21.Text = "0"
+        TextBox20.Text = "0"
+        TextBox16.Text = "0"
+        TextBox22.Text = "0"
+    End Sub
+
+    Private Sub RadioButton13_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton13.CheckedChanged
+        If RadioButton13.Checked = True Then
+            LabelInduc.Text = "Inductance"
+        End If
+    End Sub
+
+    Private Sub RadioButton14_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton14.CheckedChanged
+        If RadioButton14.Checked = True Then
+            LabelInduc.Text = "Capacitance"
+        End If
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+
+        Dim Freq, Induc, React As Decimal
+
+        Try
+            Freq = TextBox26.Text
+            Induc = TextBox25.Text
+
+            ' In capacitive mode TextBox25 holds farads. A zero there or in the frequency gives an
+            ' infinite Double, which does not convert to Decimal and ends in the message.
+            If RadioButton13.Checked = True Then
+                React = 2 * Math.PI * Freq * Induc
+            ElseIf RadioButton14.Checked = True Then
+                React = 1 / (2 * Math.PI * Freq * Induc)
+            End If
+            TextBox23.Text = React
+        Catch ex As Exception
+            MessageBox.Show("Please check your Numbers")
+        End Try
+    End Sub
+
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        TextBox26.Text = "0"
+        TextBox25.Text = "0"
+        TextBox23.Text = "0"
+    End Sub
+
 End Class

@@ -180,6 +180,58 @@ Public Class CalculatorTabTests
     End Sub
 
     <Fact>
+    Public Sub ImpedanceThreeModesAndLabels()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabImpedance
+            Dim modes = {Tuple.Create(form.RadioButton11, {"120", "4", "0"}, "30", "Voltage Amperage "),
+                         Tuple.Create(form.RadioButton10, {"3", "4", "0"}, "5", "Resistance Reactance "),
+                         Tuple.Create(form.RadioButton9, {"3", "10", "6"}, "5", "Resistance Inductive Reactance Capacitive Reactance")}
+            For Each mode In modes
+                mode.Item1.Checked = True
+                Assert.Equal(mode.Item4, form.LabelVolts2.Text & " " & form.LabelAmps2.Text & " " &
+                             If(form.TextBox16.Visible AndAlso form.LabelReact2.Visible, form.LabelReact2.Text, ""))
+                form.TextBox21.Text = mode.Item2(0)
+                form.TextBox20.Text = mode.Item2(1)
+                form.TextBox16.Text = mode.Item2(2)
+                Assert.Empty(Click(form.Button10))
+                Assert.Equal(mode.Item3, form.TextBox22.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReactanceTwoModesAndLabel()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabReactance
+            Dim modes = {Tuple.Create(form.RadioButton14, "0.0001", 26.53D, "Capacitance"),
+                         Tuple.Create(form.RadioButton13, "0.1", 37.7D, "Inductance")}
+            For Each mode In modes
+                mode.Item1.Checked = True
+                Assert.Equal(mode.Item4, form.LabelInduc.Text)
+                form.TextBox26.Text = "60"
+                form.TextBox25.Text = mode.Item2
+                Assert.Empty(Click(form.Button12))
+                Assert.Equal(mode.Item3, Rounded(form.TextBox23))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImpedanceAndReactanceShowTheMessageForALetterOrAZeroDivisor()
+        Using form = OpenWindow()
+            form.TabHP.SelectedTab = form.TabImpedance
+            form.TextBox21.Text = "120"
+            Assert.Equal({"Please check your Numbers"}, Click(form.Button10))
+            form.TabHP.SelectedTab = form.TabReactance
+            form.RadioButton14.Checked = True
+            form.TextBox25.Text = "0.0001"
+            Assert.Equal({"Please check your Numbers"}, Click(form.Button12))
+            form.TextBox26.Text = "x"
+            Assert.Equal({"Please check your Numbers"}, Click(form.Button12))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EachResetClearsItsTab()
         Using form = OpenWindow()
             Dim tabs = {Tuple.Create(form.TabDCamps, form.BtnDCAreset, {form.TextBox1, form.TextBox2, form.TextBox3, form.TextBox4}, {"0", "0", "0.96", "0"}),
@@ -187,7 +239,9 @@ Public Class CalculatorTabTests
                         Tuple.Create(form.TabHorsepower, form.Button3, {form.TextBox9, form.TextBox10, form.TextBox11, form.TextBox12}, {"0", "0", "0", "0"}),
                         Tuple.Create(form.TabWatts, form.Button5, {form.TextBox13, form.TextBox14, form.TextBox15}, {"0", "0", "0"}),
                         Tuple.Create(form.TabKW, form.Button13, {form.TextBox27, form.TextBox28, form.TextBox29, form.TextBox30}, {"0", "0", "0", "0"}),
-                        Tuple.Create(form.TabKVA, form.Button7, {form.TextBox17, form.TextBox18, form.TextBox19}, {"0", "0", "0"})}
+                        Tuple.Create(form.TabKVA, form.Button7, {form.TextBox17, form.TextBox18, form.TextBox19}, {"0", "0", "0"}),
+                        Tuple.Create(form.TabImpedance, form.Button9, {form.TextBox16, form.TextBox20, form.TextBox21, form.TextBox22}, {"0", "0", "0", "0"}),
+                        Tuple.Create(form.TabReactance, form.Button11, {form.TextBox23, form.TextBox25, form.TextBox26}, {"0", "0", "0"})}
             For Each page In tabs
                 form.TabHP.SelectedTab = page.Item1
                 For Each box In page.Item3
