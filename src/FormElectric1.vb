@@ -23,6 +23,19 @@ Partial Public Class FormElectric1
         Me.Close()
     End Sub
 
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        ' The page chosen here is the printer settings' own, so the next Print uses it.
+        PageSetupDialog1.PageSettings = PrintForm1.PrinterSettings.DefaultPageSettings
+        PageSetupDialog1.ShowDialog()
+    End Sub
+
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        PrintDialog1.PrinterSettings = PrintForm1.PrinterSettings
+        If PrintDialog1.ShowDialog() = DialogResult.OK Then
+            PrintForm1.Print()
+        End If
+    End Sub
+
     Private Sub BtnDCAcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDCAcalc.Click
 
         Dim Volts, Amps, Eff, Hp As Decimal
