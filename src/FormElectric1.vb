@@ -36,6 +36,14 @@ Partial Public Class FormElectric1
         End If
     End Sub
 
+    Private Sub AboutJobHelperToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutJobHelperToolStripMenuItem.Click
+        MessageBox.Show(My.Application.Info.Title & " version " & My.Application.Info.Version.ToString(), "About Job Helper")
+    End Sub
+
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
+        Process.Start("calc.exe")
+    End Sub
+
     Private Sub BtnDCAcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDCAcalc.Click
 
         Dim Volts, Amps, Eff, Hp As Decimal
