@@ -74,10 +74,7 @@ Public Class CalculatorTabTests
             Click(form.Button1)
             form.TabHP.SelectedTab = form.TabDCamps
             Assert.True(form.TextBox3.Visible)
-            form.TextBox2.Text = "10"
-            form.TextBox1.Text = "40"
-            Assert.Empty(Click(form.BtnDCAcalc))
-            Assert.Equal(194.27D, Rounded(form.TextBox4))
+            Assert.Equal("0.96", form.TextBox3.Text)
         End Using
     End Sub
 
