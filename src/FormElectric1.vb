@@ -271,6 +271,10 @@ Partial Public Class FormElectric1
 
     Private Sub RadioButtonHPvPF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonHPvPF.CheckedChanged
         If RadioButtonHPvPF.Checked = True Then
+            TextBox6.Enabled = True
+            TextBox6.Visible = True
+            Label4.Enabled = True
+            Label4.Visible = True
             Label4.Text = "PowerFactor"
             Label3.Text = "HorsePower"
             Label18.Enabled = True
@@ -286,6 +290,10 @@ Partial Public Class FormElectric1
 
     Private Sub RadioButtonKWvPF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKWvPF.CheckedChanged
         If RadioButtonKWvPF.Checked = True Then
+            TextBox6.Enabled = True
+            TextBox6.Visible = True
+            Label4.Enabled = True
+            Label4.Visible = True
             Label4.Text = "PowerFactor"
             Label3.Text = "Kilowatts"
             Label18.Enabled = False
@@ -342,6 +350,10 @@ Partial Public Class FormElectric1
 
     Private Sub RadioButtonHPvPF3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonHPvPF3ph.CheckedChanged
         If RadioButtonHPvPF3ph.Checked = True Then
+            TextBox6.Enabled = True
+            TextBox6.Visible = True
+            Label4.Enabled = True
+            Label4.Visible = True
             Label4.Text = "PowerFactor"
             Label3.Text = "HorsePower"
             Label18.Enabled = True
@@ -357,6 +369,10 @@ Partial Public Class FormElectric1
 
     Private Sub RadioButtonKWvPF3ph_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonKWvPF3ph.CheckedChanged
         If RadioButtonKWvPF3ph.Checked = True Then
+            TextBox6.Enabled = True
+            TextBox6.Visible = True
+            Label4.Enabled = True
+            Label4.Visible = True
             Label4.Text = "PowerFactor"
             Label3.Text = "Kilowatts"
             Label18.Enabled = False

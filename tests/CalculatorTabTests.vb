@@ -30,19 +30,23 @@ Public Class CalculatorTabTests
     Public Sub AcAmperesEightModes()
         Using form = OpenWindow()
             form.TabHP.SelectedTab = form.TabACamps
+            ' Each horsepower and kilowatt mode follows a kVA mode, which hides the power factor box.
             Dim modes = {Tuple.Create(form.RadioButtonWVpf, "1200", 2.6D, "Watts", "SINGLE PHASE"),
-                         Tuple.Create(form.RadioButtonHPvPF, "10", 16.86D, "HorsePower", "SINGLE PHASE"),
-                         Tuple.Create(form.RadioButtonKWvPF, "10", 21.7D, "Kilowatts", "SINGLE PHASE"),
                          Tuple.Create(form.RadioButtonKVAv, "50", 104.17D, "KVA", "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButtonHPvPF, "10", 16.86D, "HorsePower", "SINGLE PHASE"),
+                         Tuple.Create(form.RadioButtonKVAv3ph, "50", 60.21D, "KVA", "THREE PHASE"),
+                         Tuple.Create(form.RadioButtonKWvPF, "10", 21.7D, "Kilowatts", "SINGLE PHASE"),
                          Tuple.Create(form.RadioButtonwvpf3ph, "10000", 12.54D, "Watts", "THREE PHASE"),
+                         Tuple.Create(form.RadioButtonKVAv, "50", 104.17D, "KVA", "SINGLE PHASE"),
                          Tuple.Create(form.RadioButtonHPvPF3ph, "10", 9.75D, "HorsePower", "THREE PHASE"),
-                         Tuple.Create(form.RadioButtonKWvPF3ph, "20", 25.09D, "Kilowatts", "THREE PHASE"),
-                         Tuple.Create(form.RadioButtonKVAv3ph, "50", 60.21D, "KVA", "THREE PHASE")}
+                         Tuple.Create(form.RadioButtonKVAv3ph, "50", 60.21D, "KVA", "THREE PHASE"),
+                         Tuple.Create(form.RadioButtonKWvPF3ph, "20", 25.09D, "Kilowatts", "THREE PHASE")}
             For Each mode In modes
                 mode.Item1.Checked = True
                 Assert.Equal(mode.Item4, form.Label3.Text)
                 Assert.Equal(mode.Item5, form.Labelphase.Text)
                 Assert.Equal(mode.Item4 <> "KVA", form.TextBox6.Visible)
+                Assert.Equal(mode.Item4 <> "KVA", form.Label4.Visible)
                 Assert.Equal(mode.Item4 = "HorsePower", form.TextBox31.Visible)
                 form.TextBox8.Text = "480"
                 form.TextBox6.Text = ".96"
