@@ -130,41 +130,39 @@ Partial Public Class FormElectric1
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         'Watts ----single phase
         Dim Amps As Single
-        Dim Hp, Pf As Decimal
-        Dim Kw, volts As Decimal
+        Dim Hp, Eff As Decimal
+        Dim Kw, Pf As Decimal
         Dim Watts As Decimal
         Dim Kva As Decimal
-        Dim wattsvtage, hpvtage, kwvtage, kvatage As Decimal
+        Dim Volts As Decimal
         ' These are Decimal, so in every branch below a zero divisor raises an exception and
         ' ends in the message, as text that fails to convert does.
-        Dim wattsvtage3ph, hpvtage3ph, kwvtage3ph As Decimal
+        Dim WattsPerAmp, kwvtage3ph As Decimal
 
         ' When no mode button is checked, this falls back to the single-phase watts calculation,
         ' so the button always gives a result instead of doing nothing.
         If RadioButtonWVpf.Checked = True OrElse Not (RadioButtonHPvPF.Checked OrElse RadioButtonKWvPF.Checked OrElse RadioButtonKVAv.Checked OrElse RadioButtonwvpf3ph.Checked OrElse RadioButtonHPvPF3ph.Checked OrElse RadioButtonKWvPF3ph.Checked OrElse RadioButtonKVAv3ph.Checked) Then
             Try
-                wattsvtage = TextBox8.Text
-                volts = TextBox6.Text
+                Volts = TextBox8.Text
+                Pf = TextBox6.Text
                 Watts = TextBox7.Text
 
-                ' TextBox6 is the box the mode handlers label PowerFactor and preset to .96, so
-                ' Amps = Watts / (TextBox8 × TextBox6). For example, 1200 W at 120 and .96 gives
-                ' 1200 / 115.2 ≈ 10.42 A.
-                wattsvtage3ph = wattsvtage * volts
-                Amps = Watts / wattsvtage3ph
+                ' For example, 1200 W at 120 V and a power factor of .96 gives 1200 / 115.2 ≈ 10.42 A.
+                WattsPerAmp = Volts * Pf
+                Amps = Watts / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers1")
             End Try
         ElseIf RadioButtonHPvPF.Checked = True Then
             Try
-                hpvtage = TextBox8.Text
-                volts = TextBox6.Text
-                Pf = TextBox31.Text
+                Volts = TextBox8.Text
+                Pf = TextBox6.Text
+                Eff = TextBox31.Text
                 Hp = TextBox7.Text
                 kwvtage3ph = Hp * 746
-                wattsvtage3ph = hpvtage * Pf * volts
-                Amps = kwvtage3ph / wattsvtage3ph
+                WattsPerAmp = Volts * Eff * Pf
+                Amps = kwvtage3ph / WattsPerAmp
                 TextBox5.Text = Amps
 
             Catch ex As Exception
@@ -172,76 +170,76 @@ Partial Public Class FormElectric1
             End Try
         ElseIf RadioButtonKWvPF.Checked = True Then
             Try
-                kwvtage = TextBox8.Text
-                volts = TextBox6.Text
+                Volts = TextBox8.Text
+                Pf = TextBox6.Text
                 Kw = TextBox7.Text
                 kwvtage3ph = Kw * 1000
-                wattsvtage3ph = kwvtage * volts
-                Amps = kwvtage3ph / wattsvtage3ph
+                WattsPerAmp = Volts * Pf
+                Amps = kwvtage3ph / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers3")
             End Try
         ElseIf RadioButtonKVAv.Checked = True Then
             Try
-                kvatage = TextBox8.Text
+                Volts = TextBox8.Text
                 Kva = TextBox7.Text
                 kwvtage3ph = Kva * 1000
                 ' Only TextBox8 and TextBox7 are read in kVA mode, so the boxes hidden by that
                 ' mode do not affect the result.
-                Amps = kwvtage3ph / kvatage
+                Amps = kwvtage3ph / Volts
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers4")
             End Try
         ElseIf RadioButtonwvpf3ph.Checked = True Then
             Try
-                wattsvtage = TextBox8.Text
-                volts = TextBox6.Text
+                Volts = TextBox8.Text
+                Pf = TextBox6.Text
                 Watts = TextBox7.Text
                 ' 1.73 approximates the square root of 3 for three-phase loads. For example, 10000
                 ' W at 480 and .96 gives 10000 / (460.8 × 1.73) ≈ 12.54 A.
-                wattsvtage3ph = (wattsvtage * volts) * 1.73
-                Amps = Watts / wattsvtage3ph
+                WattsPerAmp = (Volts * Pf) * 1.73
+                Amps = Watts / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers5")
             End Try
         ElseIf RadioButtonHPvPF3ph.Checked = True Then
             Try
-                hpvtage = TextBox8.Text
-                volts = TextBox6.Text
-                Pf = TextBox31.Text
+                Volts = TextBox8.Text
+                Pf = TextBox6.Text
+                Eff = TextBox31.Text
                 Hp = TextBox7.Text
                 kwvtage3ph = Hp * 746
-                ' For example, 10 hp with TextBox8 at 480 and 0.96 in both TextBox31 and TextBox6
-                ' gives 7460 / 765.3 ≈ 9.75 A.
-                wattsvtage3ph = (hpvtage * Pf * volts) * 1.73
-                Amps = kwvtage3ph / wattsvtage3ph
+                ' For example, 10 hp at 480 V with an efficiency and a power factor of 0.96 gives
+                ' 7460 / 765.3 ≈ 9.75 A.
+                WattsPerAmp = (Volts * Eff * Pf) * 1.73
+                Amps = kwvtage3ph / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers6")
             End Try
         ElseIf RadioButtonKWvPF3ph.Checked = True Then
             Try
-                kwvtage = TextBox8.Text
-                volts = TextBox6.Text
+                Volts = TextBox8.Text
+                Pf = TextBox6.Text
                 Kw = TextBox7.Text
                 kwvtage3ph = Kw * 1000
-                wattsvtage3ph = (kwvtage * volts) * 1.73
-                Amps = kwvtage3ph / wattsvtage3ph
+                WattsPerAmp = (Volts * Pf) * 1.73
+                Amps = kwvtage3ph / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers7")
             End Try
         ElseIf RadioButtonKVAv3ph.Checked = True Then
             Try
-                kvatage = TextBox8.Text
+                Volts = TextBox8.Text
                 Kva = TextBox7.Text
                 kwvtage3ph = Kva * 1000
                 ' For example, 50 kVA at 480 gives 50000 / 830.4 ≈ 60.21 A.
-                wattsvtage3ph = kvatage * 1.73
-                Amps = kwvtage3ph / wattsvtage3ph
+                WattsPerAmp = Volts * 1.73
+                Amps = kwvtage3ph / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers8")
