@@ -135,9 +135,10 @@ Partial Public Class FormElectric1
         Dim Watts As Decimal
         Dim Kva As Decimal
         Dim Volts As Decimal
-        ' These are Decimal, so in every branch below a zero divisor raises an exception and
-        ' ends in the message, as text that fails to convert does.
-        Dim WattsPerAmp, kwvtage3ph As Decimal
+        ' The three-phase branches keep their divisor here as Decimal, where 1.73 would leave it a
+        ' Double, so in every branch below a zero divisor raises an exception and ends in the
+        ' message, as text that fails to convert does.
+        Dim WattsPerAmp As Decimal
 
         ' When no mode button is checked, this falls back to the single-phase watts calculation,
         ' so the button always gives a result instead of doing nothing.
@@ -148,8 +149,7 @@ Partial Public Class FormElectric1
                 Watts = TextBox7.Text
 
                 ' For example, 1200 W at 120 V and a power factor of .96 gives 1200 / 115.2 ≈ 10.42 A.
-                WattsPerAmp = Volts * Pf
-                Amps = Watts / WattsPerAmp
+                Amps = Watts / (Volts * Pf)
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers1")
@@ -160,9 +160,7 @@ Partial Public Class FormElectric1
                 Pf = TextBox6.Text
                 Eff = TextBox31.Text
                 Hp = TextBox7.Text
-                kwvtage3ph = Hp * 746
-                WattsPerAmp = Volts * Eff * Pf
-                Amps = kwvtage3ph / WattsPerAmp
+                Amps = (Hp * 746) / (Volts * Eff * Pf)
                 TextBox5.Text = Amps
 
             Catch ex As Exception
@@ -173,9 +171,7 @@ Partial Public Class FormElectric1
                 Volts = TextBox8.Text
                 Pf = TextBox6.Text
                 Kw = TextBox7.Text
-                kwvtage3ph = Kw * 1000
-                WattsPerAmp = Volts * Pf
-                Amps = kwvtage3ph / WattsPerAmp
+                Amps = (Kw * 1000) / (Volts * Pf)
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers3")
@@ -184,10 +180,9 @@ Partial Public Class FormElectric1
             Try
                 Volts = TextBox8.Text
                 Kva = TextBox7.Text
-                kwvtage3ph = Kva * 1000
                 ' Only TextBox8 and TextBox7 are read in kVA mode, so the boxes hidden by that
                 ' mode do not affect the result.
-                Amps = kwvtage3ph / Volts
+                Amps = (Kva * 1000) / Volts
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers4")
@@ -211,11 +206,10 @@ Partial Public Class FormElectric1
                 Pf = TextBox6.Text
                 Eff = TextBox31.Text
                 Hp = TextBox7.Text
-                kwvtage3ph = Hp * 746
                 ' For example, 10 hp at 480 V with an efficiency and a power factor of 0.96 gives
                 ' 7460 / 765.3 ≈ 9.75 A.
                 WattsPerAmp = (Volts * Eff * Pf) * 1.73
-                Amps = kwvtage3ph / WattsPerAmp
+                Amps = (Hp * 746) / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers6")
@@ -225,9 +219,8 @@ Partial Public Class FormElectric1
                 Volts = TextBox8.Text
                 Pf = TextBox6.Text
                 Kw = TextBox7.Text
-                kwvtage3ph = Kw * 1000
                 WattsPerAmp = (Volts * Pf) * 1.73
-                Amps = kwvtage3ph / WattsPerAmp
+                Amps = (Kw * 1000) / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers7")
@@ -236,10 +229,9 @@ Partial Public Class FormElectric1
             Try
                 Volts = TextBox8.Text
                 Kva = TextBox7.Text
-                kwvtage3ph = Kva * 1000
                 ' For example, 50 kVA at 480 gives 50000 / 830.4 ≈ 60.21 A.
                 WattsPerAmp = Volts * 1.73
-                Amps = kwvtage3ph / WattsPerAmp
+                Amps = (Kva * 1000) / WattsPerAmp
                 TextBox5.Text = Amps
             Catch ex As Exception
                 MessageBox.Show("Please check your numbers8")
