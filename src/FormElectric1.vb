@@ -524,14 +524,14 @@ Partial Public Class FormElectric1
 
         Try
 
-            Dim Load, PowFactor, KVA As Decimal
-            PowFactor = TextBox14.Text
-            Load = TextBox13.Text
+            Dim Amps, Volts, Watts As Decimal
+            Volts = TextBox14.Text
+            Amps = TextBox13.Text
 
-            ' The result is the product of TextBox14 and TextBox13. With no division, only text
-            ' that fails to convert reaches the Catch.
-            KVA = PowFactor * Load
-            TextBox15.Text = KVA
+            ' Watts are volts times amperes. With no division, only text that fails to convert
+            ' reaches the Catch.
+            Watts = Volts * Amps
+            TextBox15.Text = Watts
         Catch ex As Exception
             MessageBox.Show("Please check your Numbers")
         End Try
