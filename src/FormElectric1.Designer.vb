@@ -24,7 +24,7 @@ Partial Class FormElectric1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FormElectric1))
-        Me.TabHP = New System.Windows.Forms.TabControl()
+        Me.CalculatorTabs = New System.Windows.Forms.TabControl()
         Me.TabDCamps = New System.Windows.Forms.TabPage()
         Me.BtnDCAreset = New System.Windows.Forms.Button()
         Me.BtnDCAcalc = New System.Windows.Forms.Button()
@@ -168,7 +168,7 @@ Partial Class FormElectric1
         Me.PrintForm1 = New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm(Me.components)
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog()
-        Me.TabHP.SuspendLayout()
+        Me.CalculatorTabs.SuspendLayout()
         Me.TabDCamps.SuspendLayout()
         Me.GrpBxDCamps.SuspendLayout()
         Me.TabACamps.SuspendLayout()
@@ -187,21 +187,21 @@ Partial Class FormElectric1
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'TabHP
+        'CalculatorTabs
         '
-        Me.TabHP.Controls.Add(Me.TabDCamps)
-        Me.TabHP.Controls.Add(Me.TabACamps)
-        Me.TabHP.Controls.Add(Me.TabHorsepower)
-        Me.TabHP.Controls.Add(Me.TabWatts)
-        Me.TabHP.Controls.Add(Me.TabKW)
-        Me.TabHP.Controls.Add(Me.TabKVA)
-        Me.TabHP.Controls.Add(Me.TabImpedance)
-        Me.TabHP.Controls.Add(Me.TabReactance)
-        Me.TabHP.Location = New System.Drawing.Point(12, 58)
-        Me.TabHP.Name = "TabHP"
-        Me.TabHP.SelectedIndex = 0
-        Me.TabHP.Size = New System.Drawing.Size(805, 363)
-        Me.TabHP.TabIndex = 0
+        Me.CalculatorTabs.Controls.Add(Me.TabDCamps)
+        Me.CalculatorTabs.Controls.Add(Me.TabACamps)
+        Me.CalculatorTabs.Controls.Add(Me.TabHorsepower)
+        Me.CalculatorTabs.Controls.Add(Me.TabWatts)
+        Me.CalculatorTabs.Controls.Add(Me.TabKW)
+        Me.CalculatorTabs.Controls.Add(Me.TabKVA)
+        Me.CalculatorTabs.Controls.Add(Me.TabImpedance)
+        Me.CalculatorTabs.Controls.Add(Me.TabReactance)
+        Me.CalculatorTabs.Location = New System.Drawing.Point(12, 58)
+        Me.CalculatorTabs.Name = "CalculatorTabs"
+        Me.CalculatorTabs.SelectedIndex = 0
+        Me.CalculatorTabs.Size = New System.Drawing.Size(805, 363)
+        Me.CalculatorTabs.TabIndex = 0
         '
         'TabDCamps
         '
@@ -1619,13 +1619,13 @@ Partial Class FormElectric1
         Me.ClientSize = New System.Drawing.Size(834, 506)
         Me.Controls.Add(Me.Button15)
         Me.Controls.Add(Me.DateTimePicker1)
-        Me.Controls.Add(Me.TabHP)
+        Me.Controls.Add(Me.CalculatorTabs)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "FormElectric1"
         Me.Text = "Job Helper"
-        Me.TabHP.ResumeLayout(False)
+        Me.CalculatorTabs.ResumeLayout(False)
         Me.TabDCamps.ResumeLayout(False)
         Me.TabDCamps.PerformLayout()
         Me.GrpBxDCamps.ResumeLayout(False)
@@ -1662,7 +1662,7 @@ Partial Class FormElectric1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents TabHP As System.Windows.Forms.TabControl
+    Friend WithEvents CalculatorTabs As System.Windows.Forms.TabControl
     Friend WithEvents TabDCamps As System.Windows.Forms.TabPage
     Friend WithEvents BtnDCAreset As System.Windows.Forms.Button
     Friend WithEvents BtnDCAcalc As System.Windows.Forms.Button

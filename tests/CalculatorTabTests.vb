@@ -29,7 +29,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub AcAmperesEightModes()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabACamps
+            form.CalculatorTabs.SelectedTab = form.TabACamps
             ' Each horsepower and kilowatt mode follows a kVA mode, which hides the power factor box.
             Dim modes = {Tuple.Create(form.RadioButtonWVpf, "1200", 2.6D, "Watts", "SINGLE PHASE"),
                          Tuple.Create(form.RadioButtonKVAv, "50", 104.17D, "KVA", "SINGLE PHASE"),
@@ -61,7 +61,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub AcAmperesCalculateAfterResetShowsTheMessage()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabACamps
+            form.CalculatorTabs.SelectedTab = form.TabACamps
             Click(form.Button1)
             Assert.Equal({"Please check your numbers1"}, Click(form.Button2))
             Assert.Equal("0", form.TextBox5.Text)
@@ -72,11 +72,11 @@ Public Class CalculatorTabTests
     Public Sub AcAmperesKvaModeAndResetLeaveTheDcEfficiencyBox()
         Using form = OpenWindow()
             form.RadioButtonHP.Checked = True
-            form.TabHP.SelectedTab = form.TabACamps
+            form.CalculatorTabs.SelectedTab = form.TabACamps
             form.RadioButtonKVAv.Checked = True
             form.RadioButtonKVAv3ph.Checked = True
             Click(form.Button1)
-            form.TabHP.SelectedTab = form.TabDCamps
+            form.CalculatorTabs.SelectedTab = form.TabDCamps
             Assert.True(form.TextBox3.Visible)
             Assert.Equal("0.96", form.TextBox3.Text)
         End Using
@@ -85,7 +85,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub HorsePowerThreeModes()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabHorsepower
+            form.CalculatorTabs.SelectedTab = form.TabHorsepower
             Dim modes = {Tuple.Create(form.RadioButton1, 11.58D, "DIRECT CURRENT"),
                          Tuple.Create(form.RadioButton2, 11.12D, "SINGLE PHASE"),
                          Tuple.Create(form.RadioButton3, 19.24D, "THREE PHASE")}
@@ -106,7 +106,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub Wattage()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabWatts
+            form.CalculatorTabs.SelectedTab = form.TabWatts
             form.TextBox14.Text = "120"
             form.TextBox13.Text = "10"
             Assert.Empty(Click(form.Button6))
@@ -117,7 +117,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub KilowattsModeButtons()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabKW
+            form.CalculatorTabs.SelectedTab = form.TabKW
             form.RadioButton6.Checked = True
             Assert.Equal("DIRECT CURRENT", form.Label32.Text)
             Assert.False(form.TextBox29.Visible)
@@ -133,7 +133,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub KilowattsThreeModes()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabKW
+            form.CalculatorTabs.SelectedTab = form.TabKW
             Dim modes = {Tuple.Create(form.RadioButton6, "240", 4.8D),
                          Tuple.Create(form.RadioButton5, "240", 4.32D),
                          Tuple.Create(form.RadioButton4, "480", 14.95D)}
@@ -151,7 +151,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub KilowattsReadsThePowerFactorOnlyOnAlternatingCurrent()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabKW
+            form.CalculatorTabs.SelectedTab = form.TabKW
             form.RadioButton6.Checked = True
             form.TextBox30.Text = "240"
             form.TextBox29.Text = "x"
@@ -166,7 +166,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub KilovoltAmperesTwoModesAndCaption()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabKVA
+            form.CalculatorTabs.SelectedTab = form.TabKVA
             Dim modes = {Tuple.Create(form.RadioButton8, "240", 12D, "SINGLE PHASE"),
                          Tuple.Create(form.RadioButton7, "480", 41.52D, "THREE PHASE")}
             For Each mode In modes
@@ -183,7 +183,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub ImpedanceThreeModesAndLabels()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabImpedance
+            form.CalculatorTabs.SelectedTab = form.TabImpedance
             Dim modes = {Tuple.Create(form.RadioButton11, {"120", "4", "0"}, "30", "Voltage Amperage "),
                          Tuple.Create(form.RadioButton10, {"3", "4", "0"}, "5", "Resistance Reactance "),
                          Tuple.Create(form.RadioButton9, {"3", "10", "6"}, "5", "Resistance Inductive Reactance Capacitive Reactance")}
@@ -203,7 +203,7 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub ReactanceTwoModesAndLabel()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabReactance
+            form.CalculatorTabs.SelectedTab = form.TabReactance
             Dim modes = {Tuple.Create(form.RadioButton14, "0.0001", 26.53D, "Capacitance"),
                          Tuple.Create(form.RadioButton13, "0.1", 37.7D, "Inductance")}
             For Each mode In modes
@@ -220,10 +220,10 @@ Public Class CalculatorTabTests
     <Fact>
     Public Sub ImpedanceAndReactanceShowTheMessageForALetterOrAZeroDivisor()
         Using form = OpenWindow()
-            form.TabHP.SelectedTab = form.TabImpedance
+            form.CalculatorTabs.SelectedTab = form.TabImpedance
             form.TextBox21.Text = "120"
             Assert.Equal({"Please check your Numbers"}, Click(form.Button10))
-            form.TabHP.SelectedTab = form.TabReactance
+            form.CalculatorTabs.SelectedTab = form.TabReactance
             form.RadioButton14.Checked = True
             form.TextBox25.Text = "0.0001"
             Assert.Equal({"Please check your Numbers"}, Click(form.Button12))
@@ -244,7 +244,7 @@ Public Class CalculatorTabTests
                         Tuple.Create(form.TabImpedance, form.Button9, {form.TextBox16, form.TextBox20, form.TextBox21, form.TextBox22}, {"0", "0", "0", "0"}),
                         Tuple.Create(form.TabReactance, form.Button11, {form.TextBox23, form.TextBox25, form.TextBox26}, {"0", "0", "0"})}
             For Each page In tabs
-                form.TabHP.SelectedTab = page.Item1
+                form.CalculatorTabs.SelectedTab = page.Item1
                 For Each box In page.Item3
                     box.Text = "7"
                 Next

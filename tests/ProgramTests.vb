@@ -17,7 +17,7 @@ Public Class ProgramTests
             AddHandler timer.Tick, Sub()
                                        timer.Stop()
                                        Dim window = Application.OpenForms.OfType(Of FormElectric1)().Single()
-                                       window.TabHP.SelectedTab = window.TabACamps
+                                       window.CalculatorTabs.SelectedTab = window.TabACamps
                                        window.TextBox6.Text = ".85"
                                        window.ExitToolStripMenuItem1.PerformClick()
                                    End Sub
