@@ -46,7 +46,7 @@ Partial Public Class FormElectric1
 
     Private Sub BtnDCAcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDCAcalc.Click
 
-        Dim Volts, Amps, Eff, Hp As Decimal
+        Dim Amps, Volts, Eff, Hp As Decimal
 
         If RadioButtonHP.Checked = True Then
             Label1.Text = "Horsepower"
@@ -54,14 +54,14 @@ Partial Public Class FormElectric1
                 ' Assigning text to Decimal converts it implicitly with the current culture. Empty or
                 ' non-numeric text throws and is caught below.
                 Hp = TextBox2.Text
-                Amps = TextBox1.Text
+                Volts = TextBox1.Text
                 Eff = TextBox3.Text
 
-                ' This uses 746 watts per horsepower. Decimal division by zero throws, so zero amps or
-                ' efficiency ends in the message. For example, 10 hp at 40 A and 0.96 gives 7460 /
-                ' 38.4 ≈ 194.27 V.
-                Volts = (Hp * 746) / (Amps * Eff)
-                TextBox4.Text = Volts
+                ' This uses 746 watts per horsepower. Decimal division by zero throws, so zero volts or
+                ' efficiency ends in the message. For example, 10 hp at 40 V and 0.96 gives 7460 /
+                ' 38.4 ≈ 194.27 A.
+                Amps = (Hp * 746) / (Volts * Eff)
+                TextBox4.Text = Amps
             Catch ex As Exception
                 MessageBox.Show(" This needs to be a Numeric Value")
             End Try
@@ -76,10 +76,10 @@ Partial Public Class FormElectric1
                 Label1.Text = "Kilowatts"
 
                 KW = TextBox2.Text
-                Amps = TextBox1.Text
-                ' For example, 5 kW at 25 A gives 5000 / 25 = 200 V.
-                Volts = (KW * 1000) / Amps
-                TextBox4.Text = Volts
+                Volts = TextBox1.Text
+                ' For example, 5 kW at 200 V gives 5000 / 200 = 25 A.
+                Amps = (KW * 1000) / Volts
+                TextBox4.Text = Amps
             Catch ex As Exception
                 MessageBox.Show(" This needs to be a Numeric Value")
             End Try
