@@ -446,20 +446,20 @@ Partial Public Class FormElectric1
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
-        Dim Hp, Amps, Volts, Watts, Pf, Eff As Decimal
+        Dim Hp, Amps, Eff, Watts, Pf, Volts As Decimal
 
         ' With no phase button checked, this falls back to the direct-current formula.
         If RadioButton1.Checked = True OrElse Not (RadioButton2.Checked OrElse RadioButton3.Checked) Then
             Try
 
-                Eff = TextBox11.Text
+                Volts = TextBox11.Text
                 Amps = TextBox9.Text
-                Volts = TextBox10.Text
+                Eff = TextBox10.Text
 
                 ' The divisor 746 is constant, so only text that fails to convert reaches the
-                ' Catch, and an empty box counts as such. For example, 0.9 × 20 A × 240 V = 4320
+                ' Catch, and an empty box counts as such. For example, 240 V × 20 A × 0.9 = 4320
                 ' W, about 5.79 hp.
-                Watts = Eff * Amps * Volts
+                Watts = Volts * Amps * Eff
 
                 Hp = Watts / 746
 
@@ -473,12 +473,12 @@ Partial Public Class FormElectric1
 
             Try
 
-                Eff = TextBox11.Text
+                Volts = TextBox11.Text
                 Amps = TextBox9.Text
-                Volts = TextBox10.Text
+                Eff = TextBox10.Text
                 Pf = TextBox32.Text
 
-                Watts = Eff * Amps * Volts * Pf
+                Watts = Volts * Amps * Eff * Pf
 
                 Hp = Watts / 746
 
@@ -491,15 +491,15 @@ Partial Public Class FormElectric1
 
 
             Try
-                Eff = TextBox11.Text
+                Volts = TextBox11.Text
                 Amps = TextBox9.Text
-                Volts = TextBox10.Text
+                Eff = TextBox10.Text
                 Pf = TextBox32.Text
 
                 ' The 1.73 literal is Double, so the product is computed in Double and converted
-                ' back to Decimal on assignment. For example, 0.9 × 20 × 480 × 0.96 × 1.73 ≈ 14347
+                ' back to Decimal on assignment. For example, 480 × 20 × 0.9 × 0.96 × 1.73 ≈ 14347
                 ' W, about 19.23 hp.
-                Watts = (Eff * Amps * Volts * Pf) * 1.73
+                Watts = (Volts * Amps * Eff * Pf) * 1.73
 
                 Hp = Watts / 746
 

@@ -93,9 +93,9 @@ Public Class CalculatorTabTests
                 mode.Item1.Checked = True
                 Assert.Equal(mode.Item3, form.Label28.Text)
                 Assert.Equal(mode.Item1 IsNot form.RadioButton1, form.TextBox32.Visible)
-                form.TextBox11.Text = "0.9"
+                form.TextBox11.Text = "480"
                 form.TextBox9.Text = "20"
-                form.TextBox10.Text = "480"
+                form.TextBox10.Text = "0.9"
                 form.TextBox32.Text = "0.96"
                 Assert.Empty(Click(form.Button4))
                 Assert.Equal(mode.Item2, Rounded(form.TextBox12))
